@@ -9,6 +9,7 @@ Public Class frmGioco
     Dim mousePremuto As Boolean = False
     Dim chkStart As Boolean = True
     Dim diff As Point
+    Dim tastiera As Integer
     ''' <summary>
     ''' Bounds 0 to 15 give 16 slots, one per cell of the 4x4 grid.
     ''' </summary>
@@ -41,6 +42,78 @@ Public Class frmGioco
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         GeneraSequenza()
+
+    End Sub
+
+    ''' <summary>
+    ''' Deals the fifteen tiles over the sixteen cells in a random order that can be solved. The
+    ''' cell left over becomes casellaVuota.
+    ''' </summary>
+    Private Sub GeneraSequenza()
+        Dim generatore As New Random()
+        Dim cella(15) As Integer
+        Dim i, j, scambio, inversioni As Integer
+
+        chkStart = True
+
+        For i = 0 To 15
+            posizioneCasella(i) = New Point(a + 60 * (i Mod 4), a + 60 * (i \ 4))
+            cella(i) = i
+        Next
+
+        ' cella(n) is the cell of tile n+1, and cella(15) is the free cell.
+        For i = 15 To 1 Step -1
+            j = generatore.Next(i + 1)
+            scambio = cella(i)
+            cella(i) = cella(j)
+            cella(j) = scambio
+        Next
+
+        ' Half of all orders cannot be solved. With four columns, an order can be solved when the
+        ' inversions plus the row of the free cell (0 at the top) make an odd number. Swapping
+        ' tiles 1 and 2 changes the count by one, so it turns a lost order into one that can be solved.
+        For i = 0 To 14
+            For j = i + 1 To 14
+                If cella(i) > cella(j) Then inversioni += 1
+            Next
+        Next
+        If (inversioni + cella(15) \ 4) Mod 2 = 0 Then
+            scambio = cella(0)
+            cella(0) = cella(1)
+            cella(1) = scambio
+        End If
+
+        For i = 0 To 14
+            Me.Controls("Button" & (i + 1)).Location = posizioneCasella(cella(i))
+        Next
+        casellaVuota = posizioneCasella(cella(15))
+
+        chkStart = False
+
+    End Sub
+
+    ''' <summary>
+    ''' A tile one cell away from the free cell, in the same row or column, slides into it.
+    ''' </summary>
+    Private Sub Button_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim pulsante As Button = sender
+        Dim posizione As Point = pulsante.Location
+
+        If Math.Abs(posizione.X - casellaVuota.X) + Math.Abs(posizione.Y - casellaVuota.Y) = 60 Then
+            pulsante.Location = casellaVuota
+            casellaVuota = posizione
+        Else
+            My.Computer.Audio.Play(My.Resources.errore, AudioPlayMode.Background)
+        End If
+
+    End Sub
+
+    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            mousePremuto = True
+            diff = New Point(Me.Left - MousePosition.X, Me.Top - MousePosition.Y)
+        End If
 
     End Sub
 
