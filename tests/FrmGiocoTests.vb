@@ -1,5 +1,5 @@
 ''' <summary>
-''' Each test shows a frmGioco, as the program does, and plays it through its own pulsanti.
+''' Each test shows a frmGioco, as the program does, and plays it through its own tiles.
 ''' </summary>
 Public Class FrmGiocoTests
 
@@ -22,7 +22,7 @@ Public Class FrmGiocoTests
     End Function
 
     ''' <summary>
-    ''' Checks that the fifteen pulsanti stand on fifteen distinct cells, that casellaVuota is the one
+    ''' Checks that the fifteen tiles stand on fifteen distinct cells, that casellaVuota is the one
     ''' left, and that the order can be solved: the parity of the whole arrangement, the free cell
     ''' counted as tile 16, must equal the parity of the free cell's distance from the bottom right.
     ''' </summary>
@@ -50,7 +50,7 @@ Public Class FrmGiocoTests
     End Sub
 
     ''' <summary>
-    ''' Sets pulsanti 1 to 14 in place, tile 15 in the bottom-right cell and the free cell beside it,
+    ''' Sets tiles 1 to 14 in place, tile 15 in the bottom-right cell and the free cell beside it,
     ''' then wins with a click on tile 15.
     ''' </summary>
     Private Shared Sub Vinci(form As frmGioco)
