@@ -22,6 +22,14 @@ Partial Class frmGioco
     'Non modificarla nell'editor del codice.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.AvorioWengeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.EbanoAbeteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CastagnoCastagnoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.NoceAbeteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PalissandroAbeteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CastagnoAbeteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.Button15 = New System.Windows.Forms.Button()
         Me.Button14 = New System.Windows.Forms.Button()
         Me.Button13 = New System.Windows.Forms.Button()
@@ -37,7 +45,50 @@ Partial Class frmGioco
         Me.Button3 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Button1 = New System.Windows.Forms.Button()
+        Me.ContextMenuStrip1.SuspendLayout()
         Me.SuspendLayout()
+        '
+        'AvorioWengeToolStripMenuItem
+        '
+        Me.AvorioWengeToolStripMenuItem.Name = "AvorioWengeToolStripMenuItem"
+        Me.AvorioWengeToolStripMenuItem.Size = New System.Drawing.Size(196, 22)
+        Me.AvorioWengeToolStripMenuItem.Text = "1 avorio on wenge"
+        '
+        'EbanoAbeteToolStripMenuItem
+        '
+        Me.EbanoAbeteToolStripMenuItem.Name = "EbanoAbeteToolStripMenuItem"
+        Me.EbanoAbeteToolStripMenuItem.Size = New System.Drawing.Size(196, 22)
+        Me.EbanoAbeteToolStripMenuItem.Text = "2 ebano on abete"
+        '
+        'CastagnoCastagnoToolStripMenuItem
+        '
+        Me.CastagnoCastagnoToolStripMenuItem.Name = "CastagnoCastagnoToolStripMenuItem"
+        Me.CastagnoCastagnoToolStripMenuItem.Size = New System.Drawing.Size(196, 22)
+        Me.CastagnoCastagnoToolStripMenuItem.Text = "3 castagno on castagno"
+        '
+        'NoceAbeteToolStripMenuItem
+        '
+        Me.NoceAbeteToolStripMenuItem.Name = "NoceAbeteToolStripMenuItem"
+        Me.NoceAbeteToolStripMenuItem.Size = New System.Drawing.Size(196, 22)
+        Me.NoceAbeteToolStripMenuItem.Text = "4 noce on abete"
+        '
+        'PalissandroAbeteToolStripMenuItem
+        '
+        Me.PalissandroAbeteToolStripMenuItem.Name = "PalissandroAbeteToolStripMenuItem"
+        Me.PalissandroAbeteToolStripMenuItem.Size = New System.Drawing.Size(196, 22)
+        Me.PalissandroAbeteToolStripMenuItem.Text = "5 palissandro on abete"
+        '
+        'CastagnoAbeteToolStripMenuItem
+        '
+        Me.CastagnoAbeteToolStripMenuItem.Name = "CastagnoAbeteToolStripMenuItem"
+        Me.CastagnoAbeteToolStripMenuItem.Size = New System.Drawing.Size(196, 22)
+        Me.CastagnoAbeteToolStripMenuItem.Text = "6 castagno on abete"
+        '
+        'ContextMenuStrip1
+        '
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AvorioWengeToolStripMenuItem, Me.EbanoAbeteToolStripMenuItem, Me.CastagnoCastagnoToolStripMenuItem, Me.NoceAbeteToolStripMenuItem, Me.PalissandroAbeteToolStripMenuItem, Me.CastagnoAbeteToolStripMenuItem})
+        Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
+        Me.ContextMenuStrip1.Size = New System.Drawing.Size(197, 136)
         '
         'Button15
         '
@@ -291,12 +342,14 @@ Partial Class frmGioco
         Me.Controls.Add(Me.Button3)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button1)
+        Me.ContextMenuStrip = Me.ContextMenuStrip1
         Me.Cursor = System.Windows.Forms.Cursors.Arrow
         Me.DoubleBuffered = True
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "frmGioco"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Mosaico"
+        Me.ContextMenuStrip1.ResumeLayout(False)
         Me.ResumeLayout(False)
 
     End Sub
@@ -315,5 +368,12 @@ Partial Class frmGioco
     Friend WithEvents Button13 As System.Windows.Forms.Button
     Friend WithEvents Button14 As System.Windows.Forms.Button
     Friend WithEvents Button15 As System.Windows.Forms.Button
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents AvorioWengeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EbanoAbeteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CastagnoCastagnoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NoceAbeteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PalissandroAbeteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CastagnoAbeteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
 End Class

@@ -220,6 +220,23 @@ Public Class frmGioco
     End Sub
 
     ''' <summary>
+    ''' The context menu lists the tile sets in SceltaTastiera's order. Choosing one starts a new
+    ''' game with that set, also after a win has locked the board.
+    ''' </summary>
+    Private Sub Tastiera_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AvorioWengeToolStripMenuItem.Click, EbanoAbeteToolStripMenuItem.Click, CastagnoCastagnoToolStripMenuItem.Click, NoceAbeteToolStripMenuItem.Click, PalissandroAbeteToolStripMenuItem.Click, CastagnoAbeteToolStripMenuItem.Click
+        Dim pulsante As Button
+
+        tastiera = ContextMenuStrip1.Items.IndexOf(sender) + 1
+        ResetYouWin()
+        SceltaTastiera()
+        For Each pulsante In Me.Controls
+            pulsante.Enabled = True
+        Next
+        GeneraSequenza()
+
+    End Sub
+
+    ''' <summary>
     ''' Every tile move passes through here. The click sound stays muted while chkStart is True, but
     ''' the win check runs on every position change.
     ''' </summary>

@@ -137,4 +137,19 @@ Public Class FrmGiocoTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub SceglieUnaTastieraDopoLaVittoriaEGiocaAncora()
+        Using form = Gioco()
+            Dim pulsanti = Tessere(form)
+
+            Vinci(form)
+            form.ContextMenuStrip.Items(1).PerformClick()
+
+            Assert.Equal(Color.Tan, form.BackColor)
+            Assert.True(pulsanti.All(Function(b) b.Text = "" AndAlso b.Enabled AndAlso b.BackgroundImage IsNot Nothing))
+            VerificaMescolata(form)
+            Assert.True(Enumerable.Range(0, 15).Any(Function(n) pulsanti(n).Location <> New Point(Celle(n Mod 4), Celle(n \ 4))))
+        End Using
+    End Sub
+
 End Class
