@@ -70,8 +70,9 @@ Public Class frmGioco
         Next
 
         ' Half of all orders cannot be solved. With four columns, an order can be solved when the
-        ' inversions plus the row of the free cell (0 at the top) make an odd number. Swapping
-        ' tiles 1 and 2 changes the count by one, so it turns a lost order into one that can be solved.
+        ' inversions plus the row of the free cell (0 at the top) make an odd number. Swapping the
+        ' cells of tiles 1 and 2 flips the parity of the inversions, so a lost order becomes one that
+        ' can be solved.
         For i = 0 To 14
             For j = i + 1 To 14
                 If cella(i) > cella(j) Then inversioni += 1
