@@ -3,9 +3,9 @@ Public Class frmGioco
     Dim casellaVuota As Point
     ''' <summary>
     ''' This is the left and top margin of the 4x4 grid. Tiles are 60 pixels square and laid edge to
-    ''' edge, so cells start at a, a+60, a+120 and a+180.
+    ''' edge, so cells start at margine, margine+60, margine+120 and margine+180.
     ''' </summary>
-    Dim a As Integer = 25
+    Dim margine As Integer = 25
     Dim mousePremuto As Boolean = False
     Dim chkStart As Boolean = True
     Dim diff As Point
@@ -57,7 +57,7 @@ Public Class frmGioco
         chkStart = True
 
         For i = 0 To 15
-            posizioneCasella(i) = New Point(a + 60 * (i Mod 4), a + 60 * (i \ 4))
+            posizioneCasella(i) = New Point(margine + 60 * (i Mod 4), margine + 60 * (i \ 4))
             cella(i) = i
         Next
 
@@ -143,9 +143,9 @@ Public Class frmGioco
     Private Sub HaiVinto()
 
         ' A tile n (1 to 15) is in place when it sits at column (n-1) Mod 4 and row (n-1) \ 4, at
-        ' (a + 60*column, a + 60*row). For example, Button10 is at column 1, row 2, so it must be
-        ' at (85, 145). The bottom-right cell is left for the gap, so it is never tested.
-        If (Button1.Location = New Point(a, a) AndAlso Button2.Location = New Point(a + 60, a) AndAlso Button3.Location = New Point(a + 120, a) AndAlso Button4.Location = New Point(a + 180, a) AndAlso Button5.Location = New Point(a, a + 60) AndAlso Button6.Location = New Point(a + 60, a + 60) AndAlso Button7.Location = New Point(a + 120, a + 60) AndAlso Button8.Location = New Point(a + 180, a + 60) AndAlso Button9.Location = New Point(a, a + 120) AndAlso Button10.Location = New Point(a + 60, a + 120) AndAlso Button11.Location = New Point(a + 120, a + 120) AndAlso Button12.Location = New Point(a + 180, a + 120) AndAlso Button13.Location = New Point(a, a + 180) AndAlso Button14.Location = New Point(a + 60, a + 180) AndAlso Button15.Location = New Point(a + 120, a + 180)) Then
+        ' (margine + 60*column, margine + 60*row). For example, Button10 is at column 1, row 2, so it
+        ' must be at (85, 145). The bottom-right cell is left for the gap, so it is never tested.
+        If (Button1.Location = New Point(margine, margine) AndAlso Button2.Location = New Point(margine + 60, margine) AndAlso Button3.Location = New Point(margine + 120, margine) AndAlso Button4.Location = New Point(margine + 180, margine) AndAlso Button5.Location = New Point(margine, margine + 60) AndAlso Button6.Location = New Point(margine + 60, margine + 60) AndAlso Button7.Location = New Point(margine + 120, margine + 60) AndAlso Button8.Location = New Point(margine + 180, margine + 60) AndAlso Button9.Location = New Point(margine, margine + 120) AndAlso Button10.Location = New Point(margine + 60, margine + 120) AndAlso Button11.Location = New Point(margine + 120, margine + 120) AndAlso Button12.Location = New Point(margine + 180, margine + 120) AndAlso Button13.Location = New Point(margine, margine + 180) AndAlso Button14.Location = New Point(margine + 60, margine + 180) AndAlso Button15.Location = New Point(margine + 120, margine + 180)) Then
 
             ' Clearing the images lets the orange back color and the letters show. Tiles 1 to 3
             ' spell "You" on the top row, and tiles 10 to 12 spell "Win" on the third row.

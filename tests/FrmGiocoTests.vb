@@ -4,7 +4,7 @@
 Public Class FrmGiocoTests
 
     ''' <summary>
-    ''' The left and top edges of the four columns and rows: a = 25, then a cell every 60 pixels.
+    ''' The left and top edges of the four columns and rows: margine = 25, then a cell every 60 pixels.
     ''' </summary>
     Private Shared ReadOnly Celle As Integer() = {25, 85, 145, 205}
 
